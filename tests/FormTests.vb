@@ -1,7 +1,3 @@
-Imports System.Windows.Forms
-Imports IP_Geter__4__IPアドレス自動取得ツール_
-Imports Xunit
-
 Public Class FormTests
 
     Private Declare Function unshare Lib "libc" (ByVal flags As Integer) As Integer
