@@ -48,6 +48,7 @@ Public Class FormTests
                     about = Application.OpenForms.OfType(Of AboutForm)().Single()
                     seen = String.Join("|", about.Text, about.Controls("Label2").Text, about.Controls("Label3").Text, about.Icon.Width)
                     CType(about.Controls("Button1"), Button).PerformClick()
+                    ' Runs only while AboutForm is still modal, so a broken 確認 fails instead of hanging.
                     form.BeginInvoke(New MethodInvoker(Sub() If about.Visible Then seen = "確認 left AboutForm open" : about.Hide()))
                 End Sub))
             CType(form.Controls("Button1"), Button).PerformClick()
