@@ -19,13 +19,13 @@ Partial Friend NotInheritable Class MySettings
         Get
             If m_Value Is Nothing Then
                 Global.System.Threading.Monitor.Enter(m_SyncObject)
-                If m_Value Is Nothing Then
-                    Try
+                Try
+                    If m_Value Is Nothing Then
                         m_Value = New MySettings()
-                    Finally
-                        Global.System.Threading.Monitor.Exit(m_SyncObject)
-                    End Try
-                End If
+                    End If
+                Finally
+                    Global.System.Threading.Monitor.Exit(m_SyncObject)
+                End Try
             End If
             Return m_Value
         End Get
